@@ -88,7 +88,7 @@ stop() {
 test() {
   start
   trap stop EXIT
-  BILL_URL=$URL BILL_SITE=$SITE dotnet test tests/FennorenBillTransaction.Tests.vbproj -nologo
+  BILL_URL=$URL BILL_SITE=$SITE BILL_ROOT=$ROOT dotnet test tests/FennorenBillTransaction.Tests.vbproj -nologo
 }
 
 "${1:-start}"
