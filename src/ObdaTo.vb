@@ -701,8 +701,8 @@ Public Class ObdaTo
                         ReportG4SET.celliGST1.Text = PrecisionValue
                     End If
                 Else
-                    ' These cells are added in the order Description, Base value, SGST/UTGST,
-                    ' CGST, IGST, Cess, Tax amount. They must stay in the same order as the
+                    ' These cells are added in the order Description, Base value, CGST,
+                    ' SGST/UTGST, IGST, Cess, Tax amount. They must stay in the same order as the
                     ' designed columns of TableTaxDetails, or the values land under the wrong
                     ' headings.
                     trow = New XRTableRow
@@ -729,7 +729,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT(svname)), PrecisionValue)
+                    tcell.Text = Format(Val(drowtbVT("CGST")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -737,7 +737,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("CGST")), PrecisionValue)
+                    tcell.Text = Format(Val(drowtbVT(svname)), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)

@@ -173,6 +173,12 @@ Public Class ShowObdaToTests
     End Sub
 
     <Fact>
+    Public Sub PutsEachLaterTaxBreakupAmountUnderItsHeading()
+        Dim Html As String = OpenPage("UPDATE BillDetail SET SGSTAmount = @p0" & Bill & " AND LineNo = 2", 55)
+        Assert.Equal({"GST 12%", "1000.00", "60.00", "55.00", "0.00", "0.00", "120.00"}, TaxRows(Html)(1))
+    End Sub
+
+    <Fact>
     Public Sub ClearsEmptyRemarks()
         Assert.Equal("", Text(OpenPage("UPDATE BillHeader SET Remarks = @p0" & Bill, ""), "lblRemarks"))
     End Sub
