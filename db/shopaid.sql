@@ -102,11 +102,11 @@ RETURN CONCAT(' ', name, '="',
   REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(IFNULL(value, ''),
     '&', '&amp;'), '<', '&lt;'), '>', '&gt;'), '"', '&quot;'), '''', '&apos;'), '"')//
 
--- <BillInfo><BillHeader .../></BillInfo>; no row when the bill is missing.
+-- <BillInfo><BillHeader .../></BillInfo>; 'No Record' when the bill is missing.
 CREATE PROCEDURE ssp_BillCopyHeader4Print(IN BDate DATETIME, IN BSeries VARCHAR(10),
   IN BNumber INT, IN SCode INT, IN Mode INT)
 BEGIN
-  SELECT CONCAT('<BillInfo><BillHeader',
+  SELECT IFNULL((SELECT CONCAT('<BillInfo><BillHeader',
       xattr('BillAmount', h.BillAmount), xattr('BillDate1', DATE_FORMAT(h.BillDate, '%Y-%m-%d')),
       xattr('BillTime', h.BillTime), xattr('CustomerCode', IFNULL(h.CustomerCode, 0)),
       xattr('GSTNumber', h.GSTNumber), xattr('PODAddress1', h.PODAddress1),
@@ -115,10 +115,10 @@ BEGIN
       xattr('PODStateName', h.PODStateName), xattr('Remarks', h.Remarks),
       xattr('StoreGSTIN', h.StoreGSTIN), xattr('TaxType', h.TaxType),
       xattr('TransId', h.TransId), xattr('TransactionValidity', h.TransactionValidity),
-      '/></BillInfo>') AS BillInfo
+      '/></BillInfo>')
   FROM BillHeader h
   WHERE h.BillDate = DATE(BDate) AND h.BillSeries = BSeries AND h.BillNumber = BNumber
-    AND h.StoreCode = SCode;
+    AND h.StoreCode = SCode), 'No Record') AS BillInfo;
 END//
 
 -- Mode 1: <BillDetail><Product .../>...</BillDetail>, one Product per line; else no row.
@@ -141,31 +141,31 @@ BEGIN
   HAVING COUNT(*) > 0;
 END//
 
--- <StoreDetails><Store .../></StoreDetails>; no row when the store is missing.
+-- <StoreDetails><Store .../></StoreDetails>; 'No Record' when the store is missing.
 CREATE PROCEDURE ssp_GetStoreDetails4PrintOut(IN StoreCode INT)
 BEGIN
-  SELECT CONCAT('<StoreDetails><Store',
+  SELECT IFNULL((SELECT CONCAT('<StoreDetails><Store',
       xattr('StoreName', s.StoreName), xattr('StoreBrandName', s.StoreBrandName),
       xattr('Address1', s.Address1), xattr('Address2', s.Address2), xattr('Address3', s.Address3),
       xattr('CityName', s.CityName), xattr('Pincode', s.Pincode), xattr('StateName', s.StateName),
       xattr('CountryName', s.CountryName), xattr('Mobile', s.Mobile),
       xattr('LandLine', s.LandLine), xattr('Fax', s.Fax), xattr('Email', s.Email),
-      xattr('CIN', s.CIN), '/></StoreDetails>') AS StoreDetails
+      xattr('CIN', s.CIN), '/></StoreDetails>')
   FROM Store s
-  WHERE s.StoreCode = StoreCode;
+  WHERE s.StoreCode = StoreCode), 'No Record') AS StoreDetails;
 END//
 
--- <CustomerInfo><CustomerDetails .../></CustomerInfo>; no row when the customer is missing.
+-- <CustomerInfo><CustomerDetails .../></CustomerInfo>; 'No Record' when the customer is missing.
 CREATE PROCEDURE ssp_GetCustomerDetails4Print(IN CustomerCode INT, IN StoreCode INT)
 BEGIN
-  SELECT CONCAT('<CustomerInfo><CustomerDetails',
+  SELECT IFNULL((SELECT CONCAT('<CustomerInfo><CustomerDetails',
       xattr('CustomerName', c.CustomerName), xattr('CAAddress1', c.CAAddress1),
       xattr('CAAddress2', c.CAAddress2), xattr('CAAddress3', c.CAAddress3),
       xattr('CACityName', c.CACityName), xattr('CAPinCode', c.CAPinCode),
       xattr('CAMobile', c.CAMobile), xattr('CALandLine', c.CALandLine), xattr('CIN', c.CIN),
-      '/></CustomerInfo>') AS CustomerInfo
+      '/></CustomerInfo>')
   FROM Customer c
-  WHERE c.CustomerCode = CustomerCode AND c.StoreCode = StoreCode;
+  WHERE c.CustomerCode = CustomerCode AND c.StoreCode = StoreCode), 'No Record') AS CustomerInfo;
 END//
 
 -- One row per tax rate (CSTValue + LSTValue) of the bill's lines, ordered by rate.

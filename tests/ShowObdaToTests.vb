@@ -184,10 +184,13 @@ Public Class ShowObdaToTests
     End Sub
 
     <Theory>
-    <InlineData("UPDATE BillHeader SET BillNumber = BillNumber + 1", "ssp_BillCopyHeader4Print")>
+    <InlineData("UPDATE BillHeader SET BillNumber = BillNumber + 1", "No Record - ssp_BillCopyHeader4Print")>
     <InlineData("DELETE FROM BillDetail", "No Record on mode 1 - ssp_BillCopyDetail4Print")>
+    <InlineData("DELETE FROM Store", " - ssp_GetStoreDetails4PrintOut")>
+    <InlineData("DELETE FROM Customer", " - ssp_GetCustomerDetails4Print")>
+    <InlineData("DROP PROCEDURE ssp_BillCopyPaymentDetails", "Internal Server Error    997")>
     Public Sub RefusesABillThatCannotBePrinted(ByVal Sql As String, ByVal Message As String)
-        Dim Html As String = OpenPage(Sql & Bill)
+        Dim Html As String = OpenPage(Sql)
         Assert.DoesNotContain("class=""report""", Html)
         Assert.Contains(Message, Html)
     End Sub
