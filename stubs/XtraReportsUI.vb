@@ -52,7 +52,10 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Property UseBackColor As Boolean = True
     End Class
 
+    ''' <summary>A report control; the designer code's BeginInit and EndInit do nothing here.</summary>
     Public Class XRControl
+        Implements ISupportInitialize
+
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Location As Point
@@ -86,6 +89,12 @@ Namespace Global.DevExpress.XtraReports.UI
                 Size = New System.Drawing.Size(Size.Width, value)
             End Set
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public MustInherit Class Band
@@ -106,15 +115,8 @@ Namespace Global.DevExpress.XtraReports.UI
 
     Public Class XRTable
         Inherits XRControl
-        Implements ISupportInitialize
 
         Public ReadOnly Property Rows As New XRCollection(Of XRTableRow)
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class XRTableRow
@@ -143,7 +145,6 @@ Namespace Global.DevExpress.XtraReports.UI
 
     Public Class XRRichText
         Inherits XRControl
-        Implements ISupportInitialize
 
         Public Property SerializableRtfString As String = ""
 
@@ -158,12 +159,6 @@ Namespace Global.DevExpress.XtraReports.UI
                 Return RtfText.ToPlainText(SerializableRtfString)
             End Get
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class XtraReport
