@@ -7,8 +7,9 @@ Namespace Global.Fennoren.Web.Util4BillPrint
     ''' </summary>
     Public Class BillPrintHelper
         ''' <summary>
-        ''' The BillInfo XML of ssp_BillCopyHeader4Print for the bill keys of ParamTable (BDate,
-        ''' BSeries, BNumber, SCode) and the given Mode; "" when no bill matches.
+        ''' The text of ssp_BillCopyHeader4Print for the bill keys of ParamTable (BDate, BSeries,
+        ''' BNumber, SCode) and the given Mode: the BillInfo XML, or what the procedure returns in
+        ''' its place ("No Record" when no bill matches).
         ''' </summary>
         Public Shared Function GetBillCopyHeader4Print(ByVal Con As DbConnection, ByVal ParamTable As Hashtable, ByVal Mode As Integer) As String
             Dim Params As New Hashtable(ParamTable)
@@ -19,8 +20,8 @@ Namespace Global.Fennoren.Web.Util4BillPrint
         End Function
 
         ''' <summary>
-        ''' The text that a procedure of one parameter, StoreCode, returns; "" when it returns
-        ''' nothing. It opens a connection of its own.
+        ''' The text that a procedure of one parameter, StoreCode, returns, e.g. the StoreDetails
+        ''' XML or "No Record"; "" when it returns no row. It opens a connection of its own.
         ''' </summary>
         Public Shared Function GetResult4StoredProcedure(ByVal ProcName As String, ByVal StoreCode As Integer) As String
             Dim ParamTable As New Hashtable
