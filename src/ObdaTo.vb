@@ -187,16 +187,14 @@ Public Class ObdaTo
 
             TPFlag = Helper.GetOptionValue4ParamKey("GSTPrintConfigColumn", Print_StoreCode, Con, Nothing)
             Preference_QtyPrecision = "3"
-            ' Store details are fetched only for a nonzero store code. The store node read
-            ' below comes from this document.
-            If Print_StoreCode <> 0 Then
-                IDString = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
-                If IDString.Contains("<StoreDetails>") Then
-                    xmlBody = New XmlDocument
-                    xmlBody.LoadXml(IDString)
-                Else
-                    Throw New System.ApplicationException(FgstDetails & " - " & "ssp_GetStoreDetails4PrintOut")
-                End If
+            ' Store details are fetched for every store code. The store node read below comes
+            ' from this document.
+            IDString = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
+            If IDString.Contains("<StoreDetails>") Then
+                xmlBody = New XmlDocument
+                xmlBody.LoadXml(IDString)
+            Else
+                Throw New System.ApplicationException(IDString & " - " & "ssp_GetStoreDetails4PrintOut")
             End If
             Dim Stor As New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
             PrecisionValue = Helper.GetPrecision4FormatFnc(Stor.Precision)
@@ -219,7 +217,7 @@ Public Class ObdaTo
             If ClientCode <> "" AndAlso ClientCode <> 0 AndAlso ClientCode IsNot Nothing Then
                 xmlBody4CustInfo = GETCustomerXML(ClientCode)
                 If xmlBody4CustInfo.Contains("<CustomerInfo>") = False Then
-                    Throw New System.ApplicationException(FgstDetails & " - " & "ssp_GetCustomerDetails4Print")
+                    Throw New System.ApplicationException(xmlBody4CustInfo & " - " & "ssp_GetCustomerDetails4Print")
                 End If
                 xmlDocument4CustInfo = New XmlDocument
                 xmlDocument4CustInfo.LoadXml(xmlBody4CustInfo)
@@ -601,7 +599,7 @@ Public Class ObdaTo
                     If DR1("PaymentMode") = "Coupon" Then
                         Strb.Append(DR1("PaymentMode") & "=" & "(" & DR1("ModeReference") & "," & "Coupon type=" & DR1("ModeType") & " Amount=" & DR1("Amount") & ")")
                     ElseIf DR1("PaymentMode") = "GV" Then
-                        Strb.Append(DR1("PaymentMode") & ":" & " " & DR1("ModeReference") & "," & " Amount=" & DR1("Amount") & ")")
+                        Strb.Append(DR1("PaymentMode") & ":" & " (" & DR1("ModeReference") & "," & " Amount=" & DR1("Amount") & ")")
                     End If
                 End If
             Next
@@ -854,8 +852,8 @@ Public Class ObdaTo
             num = 2
 
             ' ExecuteScalar returns the first column of the first row, or Nothing when no row
-            ' comes back.
-            Dim str As String = Cmd.ExecuteScalar
+            ' comes back; that is returned as "".
+            Dim str As String = Convert.ToString(Cmd.ExecuteScalar)
             Return str
         Catch exception1 As Exception
 

@@ -153,7 +153,7 @@ Public Class ShowObdaToTests
     <InlineData("GV", 0, "Payment Details : Cash = 1170.00 , GV=(C-77,Amount=100.00)")>
     <InlineData("CreditCard", 0, "Payment Details : Cash = 1170.00 ,  CreditCard(Flat)=100.00")>
     <InlineData("Coupon", 1, "Payment Details : Cash = 1170.00Coupon=(C-77,Coupon type=Flat Amount=100.00)")>
-    <InlineData("GV", 1, "Payment Details : Cash = 1170.00GV: C-77, Amount=100.00)")>
+    <InlineData("GV", 1, "Payment Details : Cash = 1170.00GV: (C-77, Amount=100.00)")>
     <InlineData("Cash", 1, "Payment Details : Cash = 1170.00")>
     <InlineData("Coupon", 2, "Payment Details : Cash = 1170.00")>
     Public Sub ListsEachKindOfPaymentRow(ByVal PaymentMode As String, ByVal IsDiscount As Integer, ByVal Details As String)
@@ -186,8 +186,9 @@ Public Class ShowObdaToTests
     <Theory>
     <InlineData("UPDATE BillHeader SET BillNumber = BillNumber + 1", "No Record - ssp_BillCopyHeader4Print")>
     <InlineData("DELETE FROM BillDetail", "No Record on mode 1 - ssp_BillCopyDetail4Print")>
-    <InlineData("DELETE FROM Store", " - ssp_GetStoreDetails4PrintOut")>
-    <InlineData("DELETE FROM Customer", " - ssp_GetCustomerDetails4Print")>
+    <InlineData("DELETE FROM Store", "No Record - ssp_GetStoreDetails4PrintOut")>
+    <InlineData("DELETE FROM Customer", "No Record - ssp_GetCustomerDetails4Print")>
+    <InlineData("DROP PROCEDURE ssp_GetCustomerDetails4Print; CREATE PROCEDURE ssp_GetCustomerDetails4Print(IN CustomerCode INT, IN StoreCode INT) SELECT CustomerName FROM Customer WHERE FALSE", " - ssp_GetCustomerDetails4Print")>
     <InlineData("DROP PROCEDURE ssp_BillCopyPaymentDetails", "Internal Server Error    997")>
     Public Sub RefusesABillThatCannotBePrinted(ByVal Sql As String, ByVal Message As String)
         Dim Html As String = OpenPage(Sql)
