@@ -8,10 +8,7 @@ Partial Public Class ShowObdaTo
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim bill As Fennoren.Shopaid.Interfaces.IBillPrint = Nothing
-        Dim strSQL As String = ""
-
-        bill = BillFormatFactory.PlugFormat("ObdaTo")
+        Dim bill As IBillPrint = BillFormatFactory.PlugFormat("ObdaTo")
 
         With bill
             .StoreCode = 6
