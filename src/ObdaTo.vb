@@ -28,8 +28,6 @@ Public Class ObdaTo
     Dim Con As DbConnection
     Dim Cmd As DbCommand
     Dim rdr As DbDataReader
-    Dim ParamTable As Hashtable
-    Dim Ref As String()
 
     Public Property StoreCode() As Integer Implements Fennoren.Shopaid.Interfaces.IBillPrint.StoreCode
         Get
@@ -99,34 +97,31 @@ Public Class ObdaTo
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
         Dim daTran As DbDataAdapter = Nothing
         Dim xmlBillHead As XmlNode
-        Dim xmlBody As XmlDocument = Nothing
+        Dim xmlStoreDoc As XmlDocument = Nothing
         Dim xmlBillDoc As XmlDocument = Nothing
         Dim xmlCustomerDetail As XmlNode
         Dim xmlDocument4CustInfo As XmlDocument
         Dim xmlBody4CustInfo As String
         Dim dsTran As DataSet
         Dim dsBillpayments As DataSet
-        ' Despite its name, this variable only records which step was reached. It is set to
-        ' "1", "2", … "1005", "997" and so on as the method runs, and each catch block appends
-        ' it to the error text so a failure can be traced to a step. The values are labels,
-        ' not an order.
-        Dim Preference_QtyPrecision As String = ""
+        ' StepMark records which step was reached. It is set to "1", "2", … "1005", "997" and so
+        ' on as the method runs, and each catch block appends it to the error text so a failure
+        ' can be traced to a step. The values are labels, not an order.
+        Dim StepMark As String = ""
         Dim TaxType As Integer
         Dim TotalGross As Double
         Dim TotalQty, TotalDisc As Double
 
-        ' This local hides the class field of the same name, so the field is not touched by
-        ' this method.
         Dim ParamTable As Hashtable
         Dim TPFlag As Integer
         Dim EncryptFlag As Integer
         Dim BillNo As String
 
-        Dim IDString As String
-        Dim BillId, PrintID As Integer
+        Dim StoreDetailsText As String
+        Dim TransactionValidity, TransId As Integer
 
-        Dim RowColountt As Integer
-        Dim ReportG4SET As RWBill4LorvifenWS
+        Dim RowIndex As Integer
+        Dim BillReport As RWBill4LorvifenWS
         Dim PrecisionValue As String
         Dim QtyPrecision As String
         Dim Decimal4Transaction As String
@@ -135,7 +130,7 @@ Public Class ObdaTo
         Dim StoreInfoNode As XmlNode
         Dim ClientName As String = ""
         Dim BrandName As String
-        Dim ClientCode As String
+        Dim CustomerCode As String
         Dim TotalCGST As Double = 0
         Dim TotalSGST As Double = 0
         Dim TotalIGST As Double = 0
@@ -144,9 +139,9 @@ Public Class ObdaTo
         Dim Strb As New StringBuilder
         Try
             ParamTable = New Hashtable
-            Dim CustomerInfoXml As Hashtable = New Hashtable
+            Dim DetailParamTable As Hashtable = New Hashtable
             'connection
-            Preference_QtyPrecision = "1"
+            StepMark = "1"
             Con = Helper.GetConnection()
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
@@ -158,24 +153,24 @@ Public Class ObdaTo
             ' The printed bill number is the series followed by the number, e.g. series "A"
             ' and number 125 give "A125".
             BillNo = Print_TransactionSeries & Print_TransactionNumber
-            Dim FgstDetails As String = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
-            CustomerInfoXml.Add("BDate", Print_TransactionDate)
-            CustomerInfoXml.Add("BSeries", Print_TransactionSeries)
-            CustomerInfoXml.Add("BNumber", Print_TransactionNumber)
-            CustomerInfoXml.Add("SCode", Print_StoreCode)
+            Dim BillHeaderText As String = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
+            DetailParamTable.Add("BDate", Print_TransactionDate)
+            DetailParamTable.Add("BSeries", Print_TransactionSeries)
+            DetailParamTable.Add("BNumber", Print_TransactionNumber)
+            DetailParamTable.Add("SCode", Print_StoreCode)
             ' Mode 1 asks ssp_BillCopyDetail4Print for the product lines that fill the detail
             ' band.
-            CustomerInfoXml.Add("Mode", 1)
+            DetailParamTable.Add("Mode", 1)
             dsTran = New DataSet
-            Helper.GetResult(Con, CustomerInfoXml, "ssp_BillCopyDetail4Print", True, Nothing, dsTran, Nothing, Nothing)
-            Preference_QtyPrecision = "2"
+            Helper.GetResult(Con, DetailParamTable, "ssp_BillCopyDetail4Print", True, Nothing, dsTran, Nothing, Nothing)
+            StepMark = "2"
             ' The header is checked only after the detail query has run. The error text
             ' carries whatever the procedure returned in place of the BillInfo XML.
-            If Not FgstDetails.Contains("<BillInfo>") Then
-                Throw New System.ApplicationException(FgstDetails & " - " & "ssp_BillCopyHeader4Print")
+            If Not BillHeaderText.Contains("<BillInfo>") Then
+                Throw New System.ApplicationException(BillHeaderText & " - " & "ssp_BillCopyHeader4Print")
             End If
             xmlBillDoc = New XmlDocument
-            xmlBillDoc.LoadXml(FgstDetails)
+            xmlBillDoc.LoadXml(BillHeaderText)
 
             ' At least one product row is required; an empty result stops the print.
             If dsTran.Tables.Count > 0 AndAlso dsTran.Tables(0).Rows.Count > 0 Then
@@ -186,36 +181,36 @@ Public Class ObdaTo
             EncryptFlag = Helper.GetOptionValue4ParamKey("EncryptMobile&Email", Print_StoreCode, Con, Nothing)
 
             TPFlag = Helper.GetOptionValue4ParamKey("GSTPrintConfigColumn", Print_StoreCode, Con, Nothing)
-            Preference_QtyPrecision = "3"
+            StepMark = "3"
             ' Store details are fetched for every store code. The store node read below comes
             ' from this document.
-            IDString = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
-            If IDString.Contains("<StoreDetails>") Then
-                xmlBody = New XmlDocument
-                xmlBody.LoadXml(IDString)
+            StoreDetailsText = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
+            If StoreDetailsText.Contains("<StoreDetails>") Then
+                xmlStoreDoc = New XmlDocument
+                xmlStoreDoc.LoadXml(StoreDetailsText)
             Else
-                Throw New System.ApplicationException(IDString & " - " & "ssp_GetStoreDetails4PrintOut")
+                Throw New System.ApplicationException(StoreDetailsText & " - " & "ssp_GetStoreDetails4PrintOut")
             End If
             Dim Stor As New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
             PrecisionValue = Helper.GetPrecision4FormatFnc(Stor.Precision)
             QtyPrecision = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
             Decimal4Transaction = Helper.GetPrecision4Trans()
             Decimal4Reports = Helper.GetPrecision4Reports()
-            Preference_QtyPrecision = "4"
+            StepMark = "4"
 
-            StoreInfoNode = xmlBody.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            StoreInfoNode = xmlStoreDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ClientName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
             xmlBillHead = xmlBillDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            ClientCode = xmlBillHead.Attributes("CustomerCode").Value
+            CustomerCode = xmlBillHead.Attributes("CustomerCode").Value
             ' The TaxType attribute text is converted to Integer by late binding. A
             ' non-numeric value throws, and the general catch reports it.
             TaxType = xmlBillHead.Attributes("TaxType").Value
 
             ' The empty-string test must come before the numeric comparison. With late
-            ' binding, ClientCode <> 0 converts the string to a number, and "" would fail that
+            ' binding, CustomerCode <> 0 converts the string to a number, and "" would fail that
             ' conversion. AndAlso stops at the first False, so "" never gets that far.
-            If ClientCode <> "" AndAlso ClientCode <> 0 AndAlso ClientCode IsNot Nothing Then
-                xmlBody4CustInfo = GETCustomerXML(ClientCode)
+            If CustomerCode <> "" AndAlso CustomerCode <> 0 AndAlso CustomerCode IsNot Nothing Then
+                xmlBody4CustInfo = GETCustomerXML(CustomerCode)
                 If xmlBody4CustInfo.Contains("<CustomerInfo>") = False Then
                     Throw New System.ApplicationException(xmlBody4CustInfo & " - " & "ssp_GetCustomerDetails4Print")
                 End If
@@ -232,12 +227,12 @@ Public Class ObdaTo
                 xmlDocument4CustInfo = New XmlDocument
                 xmlDocument4CustInfo.LoadXml(xmlBody4CustInfo)
             End If
-            Preference_QtyPrecision = "5"
+            StepMark = "5"
 
             'Customer Info
             xmlCustomerDetail = xmlDocument4CustInfo.DocumentElement.SelectSingleNode("//CustomerInfo/CustomerDetails")
             dsBillpayments = New DataSet
-            Preference_QtyPrecision = "6"
+            StepMark = "6"
 
             'Store Info
             If StoreInfoNode.Attributes("StoreBrandName").Value <> "" Then
@@ -248,22 +243,22 @@ Public Class ObdaTo
                 BrandName = StoreInfoNode.Attributes("StoreName").Value
             End If
 
-            ReportG4SET = New RWBill4LorvifenWS
+            BillReport = New RWBill4LorvifenWS
 
             ' Tax types 1 and 2 label the state column SGST, and type 3 labels it UTGST. Other
             ' values leave the designed captions.
             If TaxType = 1 Then
-                ReportG4SET.XrTableCell34.Text = "SGST"
-                ReportG4SET.lblUTGST.Text = "SGST"
+                BillReport.XrTableCell34.Text = "SGST"
+                BillReport.lblUTGST.Text = "SGST"
             ElseIf TaxType = 2 Then
-                ReportG4SET.XrTableCell34.Text = "SGST"
-                ReportG4SET.lblUTGST.Text = "SGST"
+                BillReport.XrTableCell34.Text = "SGST"
+                BillReport.lblUTGST.Text = "SGST"
             ElseIf TaxType = 3 Then
-                ReportG4SET.XrTableCell34.Text = "UTGST"
-                ReportG4SET.lblUTGST.Text = "UTGST"
+                BillReport.XrTableCell34.Text = "UTGST"
+                BillReport.lblUTGST.Text = "UTGST"
             End If
-            ReportG4SET.cellStrBrName.Text = BrandName
-            Preference_QtyPrecision = "7"
+            BillReport.cellStrBrName.Text = BrandName
+            StepMark = "7"
 
             ' Throughout the address blocks, an empty value or "0" counts as not set, and that
             ' line is left out.
@@ -321,27 +316,27 @@ Public Class ObdaTo
             If StoreInfoNode.Attributes("CIN").Value <> "" Then
                 Strb.Append("CIN: " & StoreInfoNode.Attributes("CIN").Value & vbCrLf)
             End If
-            Preference_QtyPrecision = "8"
+            StepMark = "8"
 
-            ReportG4SET.lblStoreAdd.Text = Strb.ToString()
+            BillReport.lblStoreAdd.Text = Strb.ToString()
 
             'Bill Info
-            BillId = xmlBillHead.Attributes("TransactionValidity").Value
-            PrintID = xmlBillHead.Attributes("TransId").Value
+            TransactionValidity = xmlBillHead.Attributes("TransactionValidity").Value
+            TransId = xmlBillHead.Attributes("TransId").Value
             ' Type must be set before calling, because ToLower is called on it. Any Type
             ' containing "copy" adds the word "Copy" to the title, unless the bill is
             ' cancelled.
             If Print_Type.ToLower.Contains("copy") Then
-                If PrintID = 1 Then
-                    Print_Type = IIf(BillId = 1, "Tax Invoice CANCELLED", "Tax Invoice Copy")
-                ElseIf PrintID = 2 Then
-                    Print_Type = IIf(BillId = 1, "Sales Return / Credit Note CANCELLED", "Sales Return / Credit Note Copy")
+                If TransId = 1 Then
+                    Print_Type = IIf(TransactionValidity = 1, "Tax Invoice CANCELLED", "Tax Invoice Copy")
+                ElseIf TransId = 2 Then
+                    Print_Type = IIf(TransactionValidity = 1, "Sales Return / Credit Note CANCELLED", "Sales Return / Credit Note Copy")
                 End If
             Else
-                If PrintID = 1 Then
-                    Print_Type = IIf(BillId = 1, "Tax Invoice CANCELLED", "Tax Invoice")
-                ElseIf PrintID = 2 Then
-                    Print_Type = IIf(BillId = 1, "Sales Return / Credit Note CANCELLED", "Sales Return / Credit Note")
+                If TransId = 1 Then
+                    Print_Type = IIf(TransactionValidity = 1, "Tax Invoice CANCELLED", "Tax Invoice")
+                ElseIf TransId = 2 Then
+                    Print_Type = IIf(TransactionValidity = 1, "Sales Return / Credit Note CANCELLED", "Sales Return / Credit Note")
                 End If
             End If
             ' ClientName is rebuilt for the heading: the brand name if present, otherwise the
@@ -354,15 +349,15 @@ Public Class ObdaTo
             End If
             ' The heading is three lines: a leading blank, the name, and the document type,
             ' e.g. a brand name followed by "Tax Invoice Copy".
-            ReportG4SET.cellHead.Text = vbCrLf & ClientName & vbCrLf & Print_Type & vbCrLf
-            Preference_QtyPrecision = "9"
+            BillReport.cellHead.Text = vbCrLf & ClientName & vbCrLf & Print_Type & vbCrLf
+            StepMark = "9"
 
             'Customer Info
             Dim sbbadd, sbpodadd As StringBuilder
             ' Customer name, address, place of supply and delivery address are filled only for
             ' a nonzero customer. Otherwise those report controls keep their designed text.
-            If ClientCode <> "" AndAlso ClientCode <> 0 Then
-                ReportG4SET.lblCustomerName.Text = xmlCustomerDetail.Attributes("CustomerName").Value
+            If CustomerCode <> "" AndAlso CustomerCode <> 0 Then
+                BillReport.lblCustomerName.Text = xmlCustomerDetail.Attributes("CustomerName").Value
                 sbbadd = New StringBuilder
                 sbpodadd = New StringBuilder
                 If xmlCustomerDetail.Attributes("CAAddress1").Value <> "" AndAlso xmlCustomerDetail.Attributes("CAAddress1").Value <> "0" Then
@@ -392,7 +387,7 @@ Public Class ObdaTo
                     sbbadd.Append(xmlCustomerDetail.Attributes("CIN").Value)
                 End If
 
-                ReportG4SET.lblAddress1.Text = sbbadd.ToString()
+                BillReport.lblAddress1.Text = sbbadd.ToString()
 
                 Dim ShipState, PODState As String
                 ShipState = xmlBillHead.Attributes("PODStateName").Value
@@ -400,11 +395,11 @@ Public Class ObdaTo
                 ' Place of supply shows the state name and state together when both are set;
                 ' otherwise it shows whichever one is set.
                 If ShipState <> "" AndAlso ShipState <> "0" AndAlso PODState <> "" AndAlso PODState <> "0" Then
-                    ReportG4SET.cellPlaceOfSupply.Text = ": " & ShipState & " & " & PODState
+                    BillReport.cellPlaceOfSupply.Text = ": " & ShipState & " & " & PODState
                 ElseIf ShipState <> "" AndAlso ShipState <> "0" Then
-                    ReportG4SET.cellPlaceOfSupply.Text = ": " & ShipState
+                    BillReport.cellPlaceOfSupply.Text = ": " & ShipState
                 ElseIf PODState <> "" AndAlso PODState <> "0" Then
-                    ReportG4SET.cellPlaceOfSupply.Text = ": " & PODState
+                    BillReport.cellPlaceOfSupply.Text = ": " & PODState
                 End If
 
                 sbpodadd = New StringBuilder
@@ -423,33 +418,33 @@ Public Class ObdaTo
                 If xmlBillHead.Attributes("PODStateName").Value <> "" AndAlso xmlBillHead.Attributes("PODStateName").Value <> "0" Then
                     sbpodadd.Append(xmlBillHead.Attributes("PODStateName").Value & "," & vbCrLf)
                 End If
-                ReportG4SET.cellDaName.Text = sbpodadd.ToString()
+                BillReport.cellDaName.Text = sbpodadd.ToString()
             End If
-            Preference_QtyPrecision = "1005"
+            StepMark = "1005"
 
             'Bill Header Info
-            ReportG4SET.lblInvoiceNo.Text = BillNo
+            BillReport.lblInvoiceNo.Text = BillNo
             ' BillDate1 is parsed with the current culture by CDate and printed as dd-MM-yyyy,
             ' followed by the bill time as stored.
             If xmlBillHead.Attributes("BillDate1").Value.Trim <> "" Then
-                ReportG4SET.lblDate.Text = CDate(xmlBillHead.Attributes("BillDate1").Value).ToString("dd-MM-yyyy") & " " & xmlBillHead.Attributes("BillTime").Value
+                BillReport.lblDate.Text = CDate(xmlBillHead.Attributes("BillDate1").Value).ToString("dd-MM-yyyy") & " " & xmlBillHead.Attributes("BillTime").Value
             End If
             ' BillAmount is passed as text, exactly as stored in the header, and printed as
             ' words.
-            ReportG4SET.lblAmtInWords.Text = Helper.AmountInWords(xmlBillHead.Attributes("BillAmount").Value)
-            Preference_QtyPrecision = "14"
+            BillReport.lblAmtInWords.Text = Helper.AmountInWords(xmlBillHead.Attributes("BillAmount").Value)
+            StepMark = "14"
 
             'Products
-            ReportG4SET.DataSource = dsTran
-            ReportG4SET.DataMember = "Product"
+            BillReport.DataSource = dsTran
+            BillReport.DataMember = "Product"
             Dim iSNo As Integer = 0
             ' SiNo and SellPrice are added to the first table, while the report binds to the
             ' "Product" member. The first table returned by ssp_BillCopyDetail4Print must
             ' therefore be the Product table.
-            Dim columnSiNo As DataColumn = New DataColumn("SiNo", System.Type.GetType("System.Int32"))
+            Dim columnSiNo As DataColumn = New DataColumn("SiNo", GetType(Integer))
             Dim dr As DataRow
             dsTran.Tables(0).Columns.Add(columnSiNo)
-            Dim columnSellPrice As DataColumn = New DataColumn("SellPrice", System.Type.GetType("System.Decimal"))
+            Dim columnSellPrice As DataColumn = New DataColumn("SellPrice", GetType(Decimal))
             dsTran.Tables(0).Columns.Add(columnSellPrice)
 
             For Each dr In dsTran.Tables(0).Rows
@@ -486,52 +481,52 @@ Public Class ObdaTo
                 TotalDisc = TotalDisc + CDbl(dr("Discount1"))
                 TotalGross = TotalGross + CDbl(dr("GrossAmount"))
             Next
-            ReportG4SET.DataSource = dsTran
-            ReportG4SET.DataMember = "Product"
-            ReportG4SET.cellSno.DataBindings.Add("Text", dsTran, "Product.SiNo")
-            ReportG4SET.cellArticle.DataBindings.Add("Text", dsTran, "Product.AlternateProductCodes")
-            ReportG4SET.cellHSN.DataBindings.Add("Text", dsTran, "Product.HSNCode")
-            ReportG4SET.cellQty.DataBindings.Add("Text", dsTran, "Product.Quantity")
-            ReportG4SET.cellRate.DataBindings.Add("Text", dsTran, "Product.Rate", Decimal4Reports)
-            ReportG4SET.cellbaseprice.DataBindings.Add("Text", dsTran, "Product.GrossAmount", Decimal4Reports)
-            ReportG4SET.cellAmt.DataBindings.Add("Text", dsTran, "Product.TransactionAmount", Decimal4Reports)
-            ReportG4SET.cellPDisc.DataBindings.Add("Text", dsTran, "Product.Discount1")
+            BillReport.DataSource = dsTran
+            BillReport.DataMember = "Product"
+            BillReport.cellSno.DataBindings.Add("Text", dsTran, "Product.SiNo")
+            BillReport.cellArticle.DataBindings.Add("Text", dsTran, "Product.AlternateProductCodes")
+            BillReport.cellHSN.DataBindings.Add("Text", dsTran, "Product.HSNCode")
+            BillReport.cellQty.DataBindings.Add("Text", dsTran, "Product.Quantity")
+            BillReport.cellRate.DataBindings.Add("Text", dsTran, "Product.Rate", Decimal4Reports)
+            BillReport.cellbaseprice.DataBindings.Add("Text", dsTran, "Product.GrossAmount", Decimal4Reports)
+            BillReport.cellAmt.DataBindings.Add("Text", dsTran, "Product.TransactionAmount", Decimal4Reports)
+            BillReport.cellPDisc.DataBindings.Add("Text", dsTran, "Product.Discount1")
             If TaxType = 2 Then
                 ' Tax type 2 prints only IGST columns. Types 1 and 3 print CGST and
                 ' SGST/UTGST, with the rate taken from CSTValue and LSTValue.
-                ReportG4SET.celligstrate.DataBindings.Add("Text", dsTran, "Product.CSTValue", Decimal4Reports)
-                ReportG4SET.celligstamt.DataBindings.Add("Text", dsTran, "Product.CGSTAmount", Decimal4Reports)
-                ReportG4SET.cellcgstrate.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.cellcgstamt.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.cellsgstrate.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.cellsgstamt.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.cellTotalIGST.Text = Format(TotalIGST, PrecisionValue)
+                BillReport.celligstrate.DataBindings.Add("Text", dsTran, "Product.CSTValue", Decimal4Reports)
+                BillReport.celligstamt.DataBindings.Add("Text", dsTran, "Product.CGSTAmount", Decimal4Reports)
+                BillReport.cellcgstrate.DataBindings.Add("Text", dsTran, 0)
+                BillReport.cellcgstamt.DataBindings.Add("Text", dsTran, 0)
+                BillReport.cellsgstrate.DataBindings.Add("Text", dsTran, 0)
+                BillReport.cellsgstamt.DataBindings.Add("Text", dsTran, 0)
+                BillReport.cellTotalIGST.Text = Format(TotalIGST, PrecisionValue)
             ElseIf TaxType = 1 Or TaxType = 3 Then
-                ReportG4SET.cellcgstrate.DataBindings.Add("Text", dsTran, "Product.CSTValue")
-                ReportG4SET.cellcgstamt.DataBindings.Add("Text", dsTran, "Product.CGSTAmount", Decimal4Reports)
-                ReportG4SET.cellsgstrate.DataBindings.Add("Text", dsTran, "Product.LSTValue")
-                ReportG4SET.cellsgstamt.DataBindings.Add("Text", dsTran, "Product.SGSTAmount", Decimal4Reports)
-                ReportG4SET.celligstrate.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.celligstamt.DataBindings.Add("Text", dsTran, 0)
-                ReportG4SET.cellTotalSGST.Text = Format(TotalSGST, PrecisionValue)
-                ReportG4SET.cellTotalCGST.Text = Format(TotalCGST, PrecisionValue)
+                BillReport.cellcgstrate.DataBindings.Add("Text", dsTran, "Product.CSTValue")
+                BillReport.cellcgstamt.DataBindings.Add("Text", dsTran, "Product.CGSTAmount", Decimal4Reports)
+                BillReport.cellsgstrate.DataBindings.Add("Text", dsTran, "Product.LSTValue")
+                BillReport.cellsgstamt.DataBindings.Add("Text", dsTran, "Product.SGSTAmount", Decimal4Reports)
+                BillReport.celligstrate.DataBindings.Add("Text", dsTran, 0)
+                BillReport.celligstamt.DataBindings.Add("Text", dsTran, 0)
+                BillReport.cellTotalSGST.Text = Format(TotalSGST, PrecisionValue)
+                BillReport.cellTotalCGST.Text = Format(TotalCGST, PrecisionValue)
             End If
 
-            ReportG4SET.cellcessamt.DataBindings.Add("Text", dsTran, "Product.CESSAmount", Decimal4Reports)
-            ReportG4SET.cellSellingPrice.DataBindings.Add("Text", dsTran, "Product.SellPrice", Decimal4Reports)
-            ReportG4SET.cellSizeDetails.DataBindings.Add("Text", dsTran, "Product.SizeDetails")
-            ReportG4SET.cellMRP.DataBindings.Add("Text", dsTran, "Product.MRP", Decimal4Reports)
+            BillReport.cellcessamt.DataBindings.Add("Text", dsTran, "Product.CESSAmount", Decimal4Reports)
+            BillReport.cellSellingPrice.DataBindings.Add("Text", dsTran, "Product.SellPrice", Decimal4Reports)
+            BillReport.cellSizeDetails.DataBindings.Add("Text", dsTran, "Product.SizeDetails")
+            BillReport.cellMRP.DataBindings.Add("Text", dsTran, "Product.MRP", Decimal4Reports)
             ' Quantity total is shown without a precision format.
-            ReportG4SET.cellTotalQty.Text = TotalQty
-            ReportG4SET.cellTotalDisc.Text = Format(TotalDisc, PrecisionValue)
-            ReportG4SET.cellTotalBaseValue.Text = Format(TotalGross, PrecisionValue)
-            ReportG4SET.cellTotalCESS.Text = Format(TotalCess, PrecisionValue)
+            BillReport.cellTotalQty.Text = TotalQty
+            BillReport.cellTotalDisc.Text = Format(TotalDisc, PrecisionValue)
+            BillReport.cellTotalBaseValue.Text = Format(TotalGross, PrecisionValue)
+            BillReport.cellTotalCESS.Text = Format(TotalCess, PrecisionValue)
             ' The grand total comes from the header BillAmount, made absolute, not from the
             ' sum of the row amounts.
-            ReportG4SET.cellTotalAmount.Text = Format(Math.Abs(CDbl(xmlBillHead.Attributes("BillAmount").Value)), PrecisionValue)
+            BillReport.cellTotalAmount.Text = Format(Math.Abs(CDbl(xmlBillHead.Attributes("BillAmount").Value)), PrecisionValue)
 
             'Get Payment Details from DB
-            Preference_QtyPrecision = "997"
+            StepMark = "997"
 
             'CALL Stored Procedure ssp_BillCopyPaymentDetails
             If Strb.Length > 0 Then Strb.Remove(0, Strb.Length)
@@ -549,10 +544,10 @@ Public Class ObdaTo
 
             ' The table name "BillPayments" is what the loop below reads, so both must match.
             daTran.Fill(dsBillpayments, "BillPayments")
-            Preference_QtyPrecision = "290"
+            StepMark = "290"
 
             For Each DR1 As DataRow In dsBillpayments.Tables("BillPayments").Rows
-                Preference_QtyPrecision = "23"
+                StepMark = "23"
                 ' IsDiscount 0 marks a tender row, and every payment mode is listed.
                 ' IsDiscount 1 lists only Coupon and GV rows, and appends them with no
                 ' separator. Rows with any other IsDiscount value are skipped.
@@ -584,10 +579,10 @@ Public Class ObdaTo
                                 End If
                             Else
                                 If Strb.Length > 0 Then
-                                    Preference_QtyPrecision = "25"
+                                    StepMark = "25"
                                     Strb.Append(" , " & DR1("PaymentMode") & " = " & DR1("Amount"))
                                 Else
-                                    Preference_QtyPrecision = "26"
+                                    StepMark = "26"
                                     Strb.Append(DR1("PaymentMode") & " = " & DR1("Amount"))
                                 End If
                             End If
@@ -603,18 +598,15 @@ Public Class ObdaTo
                     End If
                 End If
             Next
-            Preference_QtyPrecision = "27"
+            StepMark = "27"
             ' The heading is inserted only after the loop, so the Strb.Length checks above
             ' count payment text alone. When there are no payment rows, the label reads just
             ' "Payment Details : ".
             Strb.Insert(0, "Payment Details : ")
-            ReportG4SET.lblPDetails.Text = Strb.ToString()
-            Preference_QtyPrecision = "28"
+            BillReport.lblPDetails.Text = Strb.ToString()
+            StepMark = "28"
             'Bill Tax Light
             ParamTable = New Hashtable
-            ' TransId is the same header value used above to choose between an invoice and a
-            ' credit note.
-            Dim TransId As Integer = xmlBillHead.Attributes("TransId").Value
             ParamTable.Add("TransDate", Print_TransactionDate)
             ParamTable.Add("TransSeries", Print_TransactionSeries)
             ParamTable.Add("TransNumber", Print_TransactionNumber)
@@ -627,76 +619,73 @@ Public Class ObdaTo
             Helper.GetTaxBreakUpResult(Con, ParamTable, "SSP_GetTaxBreakUp4Transaction", True, Nothing, Ds, Nothing, Nothing)
 
             'Tax Table
-            Dim savalueInt As Integer
-            Dim nfontSize As Integer
-            Dim nFontName As String = "Tahoma"
-            nfontSize = 9
-            Dim taxFont As New Font(nFontName, nfontSize, FontStyle.Regular)
-            Dim svname As String
-            svname = ""
-            ' svname selects the breakup column for state or union territory tax. Tax types 0,
-            ' 1 and 2 read "SGST" and type 3 reads "UTGST". For any other tax type svname
-            ' stays empty, and the column lookups below fail.
+            Dim RowNumber As Integer
+            Dim taxFont As New Font("Tahoma", 9, FontStyle.Regular)
+            Dim StateTaxColumn As String
+            StateTaxColumn = ""
+            ' StateTaxColumn selects the breakup column for state or union territory tax. Tax
+            ' types 0, 1 and 2 read "SGST" and type 3 reads "UTGST". For any other tax type
+            ' StateTaxColumn stays empty, and the column lookups below fail.
             If ((TaxType = 1) Or (TaxType = 0)) Then
-                ReportG4SET.XrTableCell34.Text = "SGST"
-                svname = "SGST"
+                BillReport.XrTableCell34.Text = "SGST"
+                StateTaxColumn = "SGST"
 
             ElseIf TaxType = 2 Then
-                ReportG4SET.XrTableCell34.Text = "SGST"
-                svname = "SGST"
+                BillReport.XrTableCell34.Text = "SGST"
+                StateTaxColumn = "SGST"
 
             ElseIf TaxType = 3 Then
-                ReportG4SET.XrTableCell34.Text = "UTGST"
-                svname = "UTGST"
+                BillReport.XrTableCell34.Text = "UTGST"
+                StateTaxColumn = "UTGST"
 
             End If
-            Dim drowtbVT As DataRow
+            Dim TaxRow As DataRow
             Dim tb As DataTable
             tb = Ds.Tables(0)
             Dim trow As XRTableRow
             Dim tcell As XRTableCell
 
-            For RowColountt = 0 To tb.Rows.Count - 1
-                drowtbVT = tb.Rows(RowColountt)
-                savalueInt = RowColountt + 1
+            For RowIndex = 0 To tb.Rows.Count - 1
+                TaxRow = tb.Rows(RowIndex)
+                RowNumber = RowIndex + 1
 
                 ' The first breakup row fills the cells already in the report design. Each
                 ' later row is built as a new row and appended to TableTaxDetails.
-                If savalueInt = 1 Then
-                    If drowtbVT("Description") <> "" Then
-                        ReportG4SET.cellDesc.Text = drowtbVT("Description")
-                    Else : ReportG4SET.cellDesc.Text = ""
+                If RowNumber = 1 Then
+                    If TaxRow("Description") <> "" Then
+                        BillReport.cellDesc.Text = TaxRow("Description")
+                    Else : BillReport.cellDesc.Text = ""
                     End If
-                    If Val(drowtbVT("BaseValue")) <> 0 Then
-                        ReportG4SET.cellBaseValue.Text = Format(Val(drowtbVT("BaseValue")), PrecisionValue)
+                    If Val(TaxRow("BaseValue")) <> 0 Then
+                        BillReport.cellBaseValue.Text = Format(Val(TaxRow("BaseValue")), PrecisionValue)
                     Else
-                        ReportG4SET.cellBaseValue.Text = PrecisionValue
+                        BillReport.cellBaseValue.Text = PrecisionValue
                     End If
-                    If Val(drowtbVT("Cess")) <> 0 Then
-                        ReportG4SET.cellCess.Text = Format(Val(drowtbVT("Cess")), PrecisionValue)
+                    If Val(TaxRow("Cess")) <> 0 Then
+                        BillReport.cellCess.Text = Format(Val(TaxRow("Cess")), PrecisionValue)
                     Else
-                        ReportG4SET.cellCess.Text = PrecisionValue
+                        BillReport.cellCess.Text = PrecisionValue
                     End If
-                    If Val(drowtbVT("TaxAmount")) <> 0 Then
-                        ReportG4SET.cellTaxValue.Text = Format(Val(drowtbVT("TaxAmount")), PrecisionValue)
+                    If Val(TaxRow("TaxAmount")) <> 0 Then
+                        BillReport.cellTaxValue.Text = Format(Val(TaxRow("TaxAmount")), PrecisionValue)
                     Else
-                        ReportG4SET.cellTaxValue.Text = PrecisionValue
+                        BillReport.cellTaxValue.Text = PrecisionValue
                     End If
-                    If Val(drowtbVT(svname)) <> 0 Then
-                        ReportG4SET.cellSorUTgst.Text = Format(Val(drowtbVT(svname)), PrecisionValue)
+                    If Val(TaxRow(StateTaxColumn)) <> 0 Then
+                        BillReport.cellSorUTgst.Text = Format(Val(TaxRow(StateTaxColumn)), PrecisionValue)
                     Else
-                        ReportG4SET.cellSorUTgst.Text = PrecisionValue
+                        BillReport.cellSorUTgst.Text = PrecisionValue
                     End If
-                    If Val(drowtbVT("CGST")) <> 0 Then
-                        ReportG4SET.cellCGST1.Text = Format(Val(drowtbVT("CGST")), PrecisionValue)
+                    If Val(TaxRow("CGST")) <> 0 Then
+                        BillReport.cellCGST1.Text = Format(Val(TaxRow("CGST")), PrecisionValue)
                     Else
-                        ReportG4SET.cellCGST1.Text = PrecisionValue
+                        BillReport.cellCGST1.Text = PrecisionValue
                     End If
 
-                    If Val(drowtbVT("IGST")) <> 0 Then
-                        ReportG4SET.celliGST1.Text = Format(Val(drowtbVT("IGST")), PrecisionValue)
+                    If Val(TaxRow("IGST")) <> 0 Then
+                        BillReport.celliGST1.Text = Format(Val(TaxRow("IGST")), PrecisionValue)
                     Else
-                        ReportG4SET.celliGST1.Text = PrecisionValue
+                        BillReport.celliGST1.Text = PrecisionValue
                     End If
                 Else
                     ' These cells are added in the order Description, Base value, CGST,
@@ -709,7 +698,7 @@ Public Class ObdaTo
                     trow.Width = 517
                     tcell = New XRTableCell
                     tcell.Width = 96
-                    tcell.Text = Format(drowtbVT("Description"), "")
+                    tcell.Text = Format(TaxRow("Description"), "")
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
                     tcell.Borders = BorderSide.Left Or BorderSide.Right Or BorderSide.Bottom
                     tcell.BorderColor = Color.Black
@@ -719,7 +708,7 @@ Public Class ObdaTo
                     tcell.Width = 87
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("Basevalue")), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow("Basevalue")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -727,7 +716,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("CGST")), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow("CGST")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -735,7 +724,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT(svname)), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow(StateTaxColumn)), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -743,7 +732,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("IGST")), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow("IGST")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -751,7 +740,7 @@ Public Class ObdaTo
                     tcell.Width = 83
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("Cess")), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow("Cess")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
@@ -759,19 +748,19 @@ Public Class ObdaTo
                     tcell.Width = 82
                     tcell.Font = taxFont
                     tcell.BorderColor = Color.Black
-                    tcell.Text = Format(Val(drowtbVT("TaxAmount")), PrecisionValue)
+                    tcell.Text = Format(Val(TaxRow("TaxAmount")), PrecisionValue)
                     tcell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     tcell.Borders = BorderSide.Right Or BorderSide.Bottom
                     trow.Cells.Add(tcell)
-                    ReportG4SET.TableTaxDetails.Rows.Add(trow)
+                    BillReport.TableTaxDetails.Rows.Add(trow)
                 End If
             Next
 
             ' This is the brand name, or the heading name from above when the brand is empty.
             If BrandName <> "" Then
-                ReportG4SET.BrandORsetupName.Text = BrandName
+                BillReport.BrandORsetupName.Text = BrandName
             Else
-                ReportG4SET.BrandORsetupName.Text = ClientName
+                BillReport.BrandORsetupName.Text = ClientName
             End If
 
             'Footer - Bottom
@@ -781,33 +770,33 @@ Public Class ObdaTo
             ' keeps its designed content. HttpContext.Current is used, so this must run inside
             ' a web request.
             If File.Exists(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/" & Print_StoreCode & ".rtf")) Then
-                ReportG4SET.lblTerms.LoadFile(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/" & Print_StoreCode & ".rtf"))
+                BillReport.lblTerms.LoadFile(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/" & Print_StoreCode & ".rtf"))
             ElseIf File.Exists(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/Terms.rtf")) Then
-                ReportG4SET.lblTerms.LoadFile(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/Terms.rtf"))
+                BillReport.lblTerms.LoadFile(System.Web.HttpContext.Current.Server.MapPath("/shopaid/billpages/bills/Terms/" & ClientName & "/Terms.rtf"))
             End If
 
-            ReportG4SET.lblSign.Text = "Signature & Seal"
+            BillReport.lblSign.Text = "Signature & Seal"
 
             ' Remarks are printed only when present; otherwise the label is cleared.
             If xmlBillHead.Attributes("Remarks").Value <> "" Then
-                ReportG4SET.lblRemarks.Text = "Remarks :" & xmlBillHead.Attributes("Remarks").Value
+                BillReport.lblRemarks.Text = "Remarks :" & xmlBillHead.Attributes("Remarks").Value
             Else
-                ReportG4SET.lblRemarks.Text = ""
+                BillReport.lblRemarks.Text = ""
             End If
 
-            Return ReportG4SET
+            Return BillReport
 
         Catch ex As System.IO.IOException
             ' The order of the catch blocks matters: the specific IO and database handlers
             ' must come before the general one, because VB takes the first matching block.
             ' Database errors are passed to FormatErrorMessage, and the message thrown carries
             ' only the step marker.
-            Throw New System.ApplicationException(Preference_QtyPrecision & "Server Error    " & ex.Message)
+            Throw New System.ApplicationException(StepMark & "Server Error    " & ex.Message)
         Catch ex As DbException
             Helper.FormatErrorMessage(ex, 2)
-            Throw New System.ApplicationException("Internal Server Error    " & Preference_QtyPrecision)
+            Throw New System.ApplicationException("Internal Server Error    " & StepMark)
         Catch ex As Exception
-            Throw New System.ApplicationException(ex.Message & "   " & Preference_QtyPrecision)
+            Throw New System.ApplicationException(ex.Message & "   " & StepMark)
         Finally
             ' The connection is closed on both success and failure. The returned report is
             ' bound to dsTran, which is already filled, so it does not need the connection.
@@ -833,33 +822,32 @@ Public Class ObdaTo
     ''' </summary>
     Public Function GETCustomerXML(ByVal CCode As Object) As String
 
-        Dim num As Short
+        Dim StepMark As Short
 
         Try
-            ' num marks how far the setup got, for the error message below.
-            num = 0
+            ' StepMark marks how far the setup got, for the error message below.
+            StepMark = 0
 
             Cmd = Con.CreateCommand
             Cmd.CommandType = CommandType.StoredProcedure
             Cmd.CommandText = "ssp_GetCustomerDetails4Print"
 
-            num = 1
+            StepMark = 1
 
             ' CCode must be plain integer text; Integer.Parse rejects decimals and empty text.
             Cmd.Parameters.Add(Factory.CreateParameter(Con, "CustomerCode", Integer.Parse(CCode)))
             Cmd.Parameters.Add(Factory.CreateParameter(Con, "StoreCode", Print_StoreCode))
 
-            num = 2
+            StepMark = 2
 
             ' ExecuteScalar returns the first column of the first row, or Nothing when no row
             ' comes back; that is returned as "".
-            Dim str As String = Convert.ToString(Cmd.ExecuteScalar)
-            Return str
-        Catch exception1 As Exception
+            Return Convert.ToString(Cmd.ExecuteScalar)
+        Catch ex As Exception
 
             ' Only the step number (0, 1 or 2) is reported; the original exception text is not
             ' included in the message.
-            Throw New ApplicationException("GETCustomerXML - ErrChk - " & num.ToString)
+            Throw New ApplicationException("GETCustomerXML - ErrChk - " & StepMark.ToString)
         End Try
 
     End Function
